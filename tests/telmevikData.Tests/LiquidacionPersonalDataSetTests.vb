@@ -144,7 +144,10 @@ Public Class LiquidacionPersonalDataSetTests
 
         Dim tableClone = Assert.IsType(Of LiquidacionPersonalDataSet.LiquidacionPersonalDataTable)(ds.LiquidacionPersonal.Clone())
         Assert.NotNull(tableClone.IdColumn)
-        AssertSameValues(original, tableClone.AddLiquidacionPersonalRow(original.Id, original.LiquidacionMesAnio, original.TipoLiquidacion, original.Importe, original.Fecha, original.ImportePagado, original.LiquidacionId, original.PersonalId, original.FechaAlta, original.OperadorAltaId, original.FechaModificacion, original.OperadorModificacionId))
+        Dim cloned = tableClone.NewLiquidacionPersonalRow()
+        cloned.ItemArray = original.ItemArray
+        tableClone.AddLiquidacionPersonalRow(cloned)
+        AssertSameValues(original, tableClone.FindById(original.Id))
     End Sub
 
     <Fact>
